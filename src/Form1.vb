@@ -12,7 +12,7 @@ Public Class Form1
     End Sub
     Private Sub FacebookButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FacebookButton1.Click
     End Sub
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Process.Start("http://vellalin.example/Blog")
     End Sub
 
