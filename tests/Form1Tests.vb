@@ -1,7 +1,4 @@
-Imports System.ComponentModel
-Imports System.Reflection
-
-' Windows Forms under Mono wants one test at a time.
+' The tests create Windows Forms controls and forms: run them one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class Form1Tests

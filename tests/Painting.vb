@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Paints a control into a bitmap through DrawToBitmap and reads back its pixels.
 ''' </summary>
