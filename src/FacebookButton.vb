@@ -21,6 +21,7 @@ Public Class FacebookButton
     Private Sub FacebookButton_MouseHover(sender As Object, e As System.EventArgs) Handles MyBase.MouseHover
         Hover = False
         Checked = True
+        Invalidate()
     End Sub
 
     ''' <summary>

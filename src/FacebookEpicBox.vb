@@ -15,11 +15,11 @@ Public Class FacebookEpicBox
             G.DrawImage(SystemIcons.Information.ToBitmap, SmallRect)
         End If
 
-        ' Translucent 2 px strip across the top edge.
+        ' Translucent 2 px strips across the top edge and down the left edge.
         G.DrawRectangle(New Pen(Color.FromArgb(60, 0, 0, 0)), 0, 0, Width, 2)
         G.FillRectangle(New SolidBrush(Color.FromArgb(60, 0, 0, 0)), 0, 0, Width, 2)
-        G.DrawRectangle(New Pen(Color.FromArgb(60, 0, 0, 0)), 0, Height, 2, Height)
-        G.FillRectangle(New SolidBrush(Color.FromArgb(60, 0, 0, 0)), 0, Height, 2, Height)
+        G.DrawRectangle(New Pen(Color.FromArgb(60, 0, 0, 0)), 0, 0, 2, Height)
+        G.FillRectangle(New SolidBrush(Color.FromArgb(60, 0, 0, 0)), 0, 0, 2, Height)
 
     End Sub
 

@@ -15,8 +15,7 @@ Public Class FacebookExtraPanel
     Private TextString As String = "Hier könnte Ihr Text stehen ..."
 
     ''' <summary>
-    ''' Default icon until TopImage is set; Paint draws TopImage without a check, so it must hold an
-    ''' image.
+    ''' Default icon until TopImage is set; Paint draws the same icon while TopImage is Nothing.
     ''' </summary>
     Private TopPicImage As Bitmap = SystemIcons.Information.ToBitmap
 
@@ -80,7 +79,7 @@ Public Class FacebookExtraPanel
         G.FillRectangle(New SolidBrush(Color.FromArgb(198, 203, 223)), FullRect)
         G.FillRectangle(New SolidBrush(Color.FromArgb(255, 255, 255)), FillRect)
         G.DrawLine(New Pen(Color.FromArgb(230, 230, 230)), 6, 40, Width - 6, 40)
-        G.DrawImage(TopImage, ImageRect)
+        G.DrawImage(If(TopImage, SystemIcons.Information.ToBitmap), ImageRect)
         ' All text uses this fixed Verdana 9, not the control's Font property.
         Dim Font As New Font("Verdana", 9)
         ' Title at y 8 and subtitle at y 22, both at x 50, right of the 32 px icon that ends at x
@@ -92,8 +91,9 @@ Public Class FacebookExtraPanel
         Dim FooterRect As New Rectangle(6, Height - 29, Width - 12, 24)
         G.FillRectangle(New SolidBrush(Color.FromArgb(236, 239, 244)), FooterRect)
         G.DrawString(Me.FooterText, Font, New SolidBrush(Color.FromArgb(68, 90, 137)), 10, Height - 24)
-        ' Body text wraps inside this rectangle, starting below the divider.
-        G.DrawString(Me.TextBody, Font, Brushes.Black, New Rectangle(6, 45, Width - 12, Height - 35))
+        ' Body text wraps inside this rectangle, from below the divider down to the footer strip.
+        G.DrawString(Me.TextBody, Font, Brushes.Black, New Rectangle(6, 45, Width - 12, Height - 74))
+        Font.Dispose()
     End Sub
 
     ''' <summary>

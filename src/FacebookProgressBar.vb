@@ -17,15 +17,13 @@ Public Class FacebookProgressBar
             Return ValueInteger
         End Get
         Set(ByVal value As Integer)
-            If Me.ValueInteger < Me.MinValue Then
+            If value < Me.MinValue Then
                 Me.ValueInteger = 5
             Else
                 Me.ValueInteger = value
             End If
             If Me.ValueInteger > Me.MaxValue Then
                 Me.ValueInteger = Me.Width
-            Else
-                Me.ValueInteger = value
             End If
             Invalidate()
         End Set
@@ -77,9 +75,11 @@ Public Class FacebookProgressBar
         Dim FillRect As New Rectangle(1, 1, Width - 2, Height - 2)
         ' Fill width is Value - 4, e.g. Value 50 draws a 46 px bar starting at x 2.
         Dim ValueRect As New Rectangle(2, 2, Value - 4, Height - 4)
-        G.FillRectangle(New SolidBrush(CustomColor), BorderRect)
-        G.FillRectangle(New SolidBrush(Me.BackColor), FillRect)
-        G.FillRectangle(New SolidBrush(CustomColor), ValueRect)
+        Using CustomBrush As New SolidBrush(CustomColor), BackBrush As New SolidBrush(Me.BackColor)
+            G.FillRectangle(CustomBrush, BorderRect)
+            G.FillRectangle(BackBrush, FillRect)
+            G.FillRectangle(CustomBrush, ValueRect)
+        End Using
     End Sub
 
 End Class

@@ -8,8 +8,10 @@ Public Class FacebookSubPanel
         Dim G As Graphics = e.Graphics
         Dim BorderRect As New Rectangle(0, 0, Width, Height)
         Dim FillRect As New Rectangle(1, 1, Width - 2, Height - 2)
-        G.FillRectangle(New SolidBrush(Color.FromArgb(222, 222, 222)), BorderRect)
-        G.FillRectangle(New SolidBrush(Color.FromArgb(240, 243, 248)), FillRect)
+        Using BorderBrush As New SolidBrush(Color.FromArgb(222, 222, 222)), FillBrush As New SolidBrush(Color.FromArgb(240, 243, 248))
+            G.FillRectangle(BorderBrush, BorderRect)
+            G.FillRectangle(FillBrush, FillRect)
+        End Using
     End Sub
 
     ''' <summary>

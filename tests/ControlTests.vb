@@ -56,6 +56,10 @@ Public Class ControlTests
             ' The body runs on below its first line and leaves the 6 px right margin blank.
             Assert.True(Count(card, New Rectangle(6, 62, 288, 40), Color.White) < 288 * 40)
             Assert.Equal(5 * 120, Count(card, New Rectangle(294, 45, 5, 120), Color.White))
+
+            ' With TopImage set to Nothing the information icon stands in its place.
+            panel.TopImage = Nothing
+            Assert.True(Count(Render(panel), New Rectangle(6, 6, 32, 32), Color.White) < 32 * 32)
         End Using
     End Sub
 
