@@ -6,9 +6,9 @@ Public Class FacebookProgressBar
 
     Private ValueInteger As Integer = 1
 
-    Private MaxValueString As Integer = 100
+    Private MaxValueInteger As Integer = 100
 
-    Private MinValueString As Integer = 0
+    Private MinValueInteger As Integer = 0
 
     Private FaceCustomColor As Color = Color.FromArgb(57, 85, 154)
 
@@ -34,19 +34,19 @@ Public Class FacebookProgressBar
     ''' </summary>
     Public Property MaxValue() As Integer
         Get
-            Return MaxValueString
+            Return MaxValueInteger
         End Get
         Set(value As Integer)
-            MaxValueString = value
+            MaxValueInteger = value
         End Set
     End Property
 
     Public Property MinValue() As Integer
         Get
-            Return MinValueString
+            Return MinValueInteger
         End Get
         Set(value As Integer)
-            MinValueString = value
+            MinValueInteger = value
             Invalidate()
         End Set
     End Property
