@@ -6,13 +6,13 @@ Public Class FacebookEpicBox
 
     Private Sub FacebookEpicBox_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         Dim G As Graphics = e.Graphics
-        Dim SmallRect As New Rectangle(0, 0, Width, Height)
+        Dim FullRect As New Rectangle(0, 0, Width, Height)
 
         ' With no image, the system information icon fills the control.
         If Me.Image IsNot Nothing Then
-            G.DrawImage(Me.Image, SmallRect)
+            G.DrawImage(Me.Image, FullRect)
         Else
-            G.DrawImage(SystemIcons.Information.ToBitmap, SmallRect)
+            G.DrawImage(SystemIcons.Information.ToBitmap, FullRect)
         End If
 
         ' Translucent 2 px strips across the top edge and down the left edge.

@@ -5,11 +5,11 @@ Public Class FacebookPictureBox
         Dim G As Graphics = e.Graphics
         ' Layers are a grey 1 px edge, a near-white ring, and a light blue area inset 5 px behind
         ' the image.
-        Dim LowLine As New Rectangle(0, 0, Width, Height)
-        Dim FullRect As New Rectangle(1, 1, Width - 2, Height - 2)
+        Dim BorderRect As New Rectangle(0, 0, Width, Height)
+        Dim FillRect As New Rectangle(1, 1, Width - 2, Height - 2)
         Dim ImageRect As New Rectangle(5, 5, Width - 10, Height - 10)
-        G.FillRectangle(New SolidBrush(Color.FromArgb(178, 178, 178)), LowLine)
-        G.FillRectangle(New SolidBrush(Color.FromArgb(254, 254, 254)), FullRect)
+        G.FillRectangle(New SolidBrush(Color.FromArgb(178, 178, 178)), BorderRect)
+        G.FillRectangle(New SolidBrush(Color.FromArgb(254, 254, 254)), FillRect)
         G.FillRectangle(New SolidBrush(Color.FromArgb(240, 243, 248)), ImageRect)
         ' The image is scaled into ImageRect here, e.g. 110x110 for the default 120x120 size,
         ' whatever SizeMode says.
