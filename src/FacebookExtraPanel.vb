@@ -12,7 +12,7 @@ Public Class FacebookExtraPanel
 
     Private FooterTextString As String = "Hier könnte Ihr FooterText stehen ..."
 
-    Private TextString As String = "Hier könnte Ihr Text stehen ..."
+    Private TextBodyString As String = "Hier könnte Ihr Text stehen ..."
 
     ''' <summary>
     ''' Default icon until TopImage is set; Paint draws the same icon while TopImage is Nothing.
@@ -51,10 +51,10 @@ Public Class FacebookExtraPanel
 
     Public Property TextBody() As String
         Get
-            Return TextString
+            Return TextBodyString
         End Get
         Set(value As String)
-            TextString = value
+            TextBodyString = value
             Invalidate()
         End Set
     End Property
@@ -81,19 +81,19 @@ Public Class FacebookExtraPanel
         G.DrawLine(New Pen(Color.FromArgb(230, 230, 230)), 6, 40, Width - 6, 40)
         G.DrawImage(If(TopImage, SystemIcons.Information.ToBitmap), ImageRect)
         ' All text uses this fixed Verdana 9, not the control's Font property.
-        Dim Font As New Font("Verdana", 9)
+        Dim TextFont As New Font("Verdana", 9)
         ' Title at y 8 and subtitle at y 22, both at x 50, right of the 32 px icon that ends at x
         ' 38.
-        G.DrawString(TopText, Font, New SolidBrush(Color.FromArgb(71, 86, 145)), 50, 8)
-        G.DrawString(TopSubText, Font, New SolidBrush(Color.FromArgb(119, 119, 119)), 50, 22)
+        G.DrawString(TopText, TextFont, New SolidBrush(Color.FromArgb(71, 86, 145)), 50, 8)
+        G.DrawString(TopSubText, TextFont, New SolidBrush(Color.FromArgb(119, 119, 119)), 50, 22)
         ' Footer strip is 24 px high and ends 5 px above the bottom; its text starts at Height -
         ' 24.
         Dim FooterRect As New Rectangle(6, Height - 29, Width - 12, 24)
         G.FillRectangle(New SolidBrush(Color.FromArgb(236, 239, 244)), FooterRect)
-        G.DrawString(Me.FooterText, Font, New SolidBrush(Color.FromArgb(68, 90, 137)), 10, Height - 24)
+        G.DrawString(Me.FooterText, TextFont, New SolidBrush(Color.FromArgb(68, 90, 137)), 10, Height - 24)
         ' Body text wraps inside this rectangle, from below the divider down to the footer strip.
-        G.DrawString(Me.TextBody, Font, Brushes.Black, New Rectangle(6, 45, Width - 12, Height - 74))
-        Font.Dispose()
+        G.DrawString(Me.TextBody, TextFont, Brushes.Black, New Rectangle(6, 45, Width - 12, Height - 74))
+        TextFont.Dispose()
     End Sub
 
     ''' <summary>
