@@ -33,7 +33,6 @@ Public Class FacebookHeader
         Dim FullRect As New Rectangle(0, 0, Width, Height)
         G.FillRectangle(New SolidBrush(BackColor), FullRect)
         G.FillRectangle(New SolidBrush(Color.FromArgb(60, 0, 0, 0)), LowLine)
-        Dim Font As New Font("Verdana", 18, FontStyle.Bold)
         ' The heading uses the control's Font, which the constructor sets to Verdana 18 bold.
         G.DrawString(HeadText, Me.Font, Brushes.White, FullRect.X + 15, FullRect.Y + 4)
     End Sub
